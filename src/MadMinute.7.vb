@@ -14,9 +14,8 @@ Partial Public Class MadMinute
         If MessageBox.Show("Do you want to start?", "Mad Minute", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
             Timer1.Enabled = True
         Else
-            ' Application.Exit does not return early: the rest of this handler still runs, and the
-            ' status box is set to "Paused." before the application closes.
-            Application.Exit()
+            ' End stops the whole process at once; the form is never shown.
+            End
         End If
         ' Turns the timer state into the status text in two steps. An enabled timer gives
         ' "Active!" and a disabled one gives "Paused.".
