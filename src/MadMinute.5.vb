@@ -178,7 +178,7 @@ Partial Public Class MadMinute
     End Sub
 
     'Sub which asks the player whether to draw the game to a close
-    Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click
+    Private Sub cmdStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStop.Click, mnuStop.Click
         ' The form is hidden before the prompt appears, so the problems stay out of sight while
         ' the question is open. This has to come before MessageBox.Show, because that call does
         ' not return until the pupil answers.

@@ -34,6 +34,18 @@ Partial Public Class MadMinute
         txtTestActiveStat.Text = LParse
     End Sub
 
+    ''' <summary>
+    ''' Timer > On and Timer > Off start and stop the minute, and the status box shows its state.
+    ''' </summary>
+    Private Sub mnuOnOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuOn.Click, mnuOff.Click
+        Timer1.Enabled = sender Is mnuOn
+        If Timer1.Enabled = True Then
+            txtTestActiveStat.Text = "Active!"
+        Else
+            txtTestActiveStat.Text = "Paused."
+        End If
+    End Sub
+
 
     ''' <summary>
     ''' Recomputes all thirty products from the label text at the moment it is called. Each label
@@ -75,7 +87,7 @@ Partial Public Class MadMinute
         AnsThirty = lblTopNumThirty.Text * lblBtmNumThirty.Text
     End Sub
 
-    Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click
+    Private Sub cmdDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDone.Click, mnuDone.Click
         ' The timer is stopped before the status is derived below, so the box always reads
         ' "Paused." from here on.
         Timer1.Enabled = False
