@@ -183,7 +183,7 @@ Partial Public Class MadMinute
         '
         Me.lblTopNumOne.Location = New System.Drawing.Point(88, 27)
         Me.lblTopNumOne.Name = "lblTopNumOne"
-        Me.lblTopNumOne.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumOne.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumOne.TabIndex = 0
         '
         'lblTopNumTwo
@@ -244,7 +244,7 @@ Partial Public Class MadMinute
         '
         'lblBtmNumEleven
         '
-        Me.lblBtmNumEleven.Location = New System.Drawing.Point(88, 261)
+        Me.lblBtmNumEleven.Location = New System.Drawing.Point(90, 150)
         Me.lblBtmNumEleven.Name = "lblBtmNumEleven"
         Me.lblBtmNumEleven.Size = New System.Drawing.Size(18, 16)
         Me.lblBtmNumEleven.TabIndex = 0
@@ -267,21 +267,21 @@ Partial Public Class MadMinute
         '
         Me.lblTopNumFive.Location = New System.Drawing.Point(390, 27)
         Me.lblTopNumFive.Name = "lblTopNumFive"
-        Me.lblTopNumFive.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumFive.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumFive.TabIndex = 0
         '
         'lblTopNumSix
         '
         Me.lblTopNumSix.Location = New System.Drawing.Point(468, 27)
         Me.lblTopNumSix.Name = "lblTopNumSix"
-        Me.lblTopNumSix.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumSix.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumSix.TabIndex = 0
         '
         'lblTopNumSeven
         '
         Me.lblTopNumSeven.Location = New System.Drawing.Point(543, 27)
         Me.lblTopNumSeven.Name = "lblTopNumSeven"
-        Me.lblTopNumSeven.Size = New System.Drawing.Size(14, 12)
+        Me.lblTopNumSeven.Size = New System.Drawing.Size(14, 16)
         Me.lblTopNumSeven.TabIndex = 0
         '
         'lblBtmNumSeven
@@ -295,14 +295,14 @@ Partial Public Class MadMinute
         '
         Me.lblTopNumEight.Location = New System.Drawing.Point(615, 27)
         Me.lblTopNumEight.Name = "lblTopNumEight"
-        Me.lblTopNumEight.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumEight.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumEight.TabIndex = 0
         '
         'lblTopNumNine
         '
         Me.lblTopNumNine.Location = New System.Drawing.Point(690, 27)
         Me.lblTopNumNine.Name = "lblTopNumNine"
-        Me.lblTopNumNine.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumNine.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumNine.TabIndex = 0
         '
         'lblTopNumFourteen
@@ -344,7 +344,7 @@ Partial Public Class MadMinute
         '
         Me.lblTopNumTen.Location = New System.Drawing.Point(762, 27)
         Me.lblTopNumTen.Name = "lblTopNumTen"
-        Me.lblTopNumTen.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumTen.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumTen.TabIndex = 0
         '
         'lblBtmNumEight
@@ -844,14 +844,14 @@ Partial Public Class MadMinute
         '
         'lblTopNumTwentyone
         '
-        Me.lblTopNumTwentyone.Location = New System.Drawing.Point(90, 150)
+        Me.lblTopNumTwentyone.Location = New System.Drawing.Point(88, 246)
         Me.lblTopNumTwentyone.Name = "lblTopNumTwentyone"
-        Me.lblTopNumTwentyone.Size = New System.Drawing.Size(18, 12)
+        Me.lblTopNumTwentyone.Size = New System.Drawing.Size(18, 16)
         Me.lblTopNumTwentyone.TabIndex = 0
         '
         'lblBtmNumTwentyone
         '
-        Me.lblBtmNumTwentyone.Location = New System.Drawing.Point(88, 246)
+        Me.lblBtmNumTwentyone.Location = New System.Drawing.Point(88, 261)
         Me.lblBtmNumTwentyone.Name = "lblBtmNumTwentyone"
         Me.lblBtmNumTwentyone.Size = New System.Drawing.Size(18, 16)
         Me.lblBtmNumTwentyone.TabIndex = 44
