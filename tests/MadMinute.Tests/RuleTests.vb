@@ -1,0 +1,77 @@
+''' <summary>The rules that scoring rests on, on a form as the program creates it.</summary>
+Public Class RuleTests
+
+    Private Shared Function Text(ByVal form As MadMinute, ByVal kind As String, ByVal k As Integer) As String
+        Return Boxes.Part(form, kind & Boxes.Word(k)).Text
+    End Function
+
+    Private Shared Sub Problem(ByVal form As MadMinute, ByVal k As Integer, ByVal top As String, ByVal bottom As String, Optional ByVal answer As String = "")
+        Boxes.Part(form, "lblTopNum" & Boxes.Word(k)).Text = top
+        Boxes.Part(form, "lblBtmNum" & Boxes.Word(k)).Text = bottom
+        Boxes.Part(form, "txtAnswer" & Boxes.Word(k)).Text = answer
+    End Sub
+
+    <Fact>
+    Public Sub HandleNullFillsOnlyBlankAnswers()
+        Using form As New MadMinute
+            For k = 1 To 30
+                Problem(form, k, "3", "4")
+            Next
+            Problem(form, 2, "0", "4")
+            Problem(form, 3, "3", "0")
+            Problem(form, 4, "3", "4", "7")
+            Problem(form, 5, "0", "4", "x")
+            form.HandleNull()
+            Dim filled = Enumerable.Range(1, 30).Select(Function(k) Text(form, "txtAnswer", k)).ToArray()
+            Assert.Equal({"0", "99", "99", "7", "x", "0"}, filled.Take(6))
+            Assert.All(filled.Skip(5), Sub(a) Assert.Equal("0", a))
+            form.HandleNull()
+            Assert.Equal(filled, Enumerable.Range(1, 30).Select(Function(k) Text(form, "txtAnswer", k)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoMathMultipliesEachProblemsOwnLabels()
+        Using form As New MadMinute
+            For k = 1 To 30
+                Problem(form, k, CStr(k Mod 9 + 1), CStr(k \ 4 + 1))
+            Next
+            form.DoMath()
+            For k = 1 To 30
+                Assert.Equal(CByte((k Mod 9 + 1) * (k \ 4 + 1)), GetType(MadMinute).GetField("Ans" & Boxes.Word(k)).GetValue(form))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnswerThatIsNoNumberStopsDoneBeforeScoring()
+        Using boxes As New Boxes(DialogResult.Yes, DialogResult.OK), form As New MadMinute
+            form.Show()
+            For k = 1 To 30
+                Problem(form, k, "3", "4", "12")
+            Next
+            Problem(form, 7, "3", "4", "twelve")
+            Assert.Throws(Of InvalidCastException)(Sub() form.cmdDone.PerformClick())
+            Assert.Equal(2, boxes.Count)
+            Assert.Equal(0, form.TotalScore)
+        End Using
+    End Sub
+
+    ''' <summary>Each problem's two numbers stand over its own answer box, tall enough to be drawn.</summary>
+    <Fact>
+    Public Sub EachProblemsNumbersStandOverItsAnswerBox()
+        Using form As New MadMinute
+            For k = 1 To 30
+                Dim top = Boxes.Part(form, "lblTopNum" & Boxes.Word(k))
+                Dim bottom = Boxes.Part(form, "lblBtmNum" & Boxes.Word(k))
+                Dim answer = Boxes.Part(form, "txtAnswer" & Boxes.Word(k))
+                Assert.InRange(bottom.Top - top.Top, 1, 19)
+                Assert.InRange(answer.Top - bottom.Top, 1, 19)
+                For Each label In {top, bottom}
+                    Assert.InRange(label.Left, answer.Left, answer.Right)
+                    Assert.True(label.Height >= label.Font.Height, label.Name & " is shorter than its font's line")
+                Next
+            Next
+        End Using
+    End Sub
+End Class
