@@ -553,7 +553,7 @@ Partial Public Class MadMinute
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(753, 39)
+        Me.Label3.Location = New System.Drawing.Point(750, 39)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(12, 15)
         Me.Label3.TabIndex = 0

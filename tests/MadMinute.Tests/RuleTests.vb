@@ -57,7 +57,7 @@ Public Class RuleTests
         End Using
     End Sub
 
-    ''' <summary>Each problem's two numbers stand over its own answer box, tall enough to be drawn.</summary>
+    ''' <summary>Each problem's two numbers stand over its own answer box, drawn whole: tall enough and not under an X sign.</summary>
     <Fact>
     Public Sub EachProblemsNumbersStandOverItsAnswerBox()
         Using form As New MadMinute
@@ -70,6 +70,9 @@ Public Class RuleTests
                 For Each label In {top, bottom}
                     Assert.InRange(label.Left, answer.Left, answer.Right)
                     Assert.True(label.Height >= label.Font.Height, label.Name & " is shorter than its font's line")
+                    For Each sign In form.Controls.OfType(Of Label).Where(Function(l) l.Text = "X")
+                        Assert.True(Drawing.Rectangle.Intersect(sign.Bounds, label.Bounds).Width <= 1, sign.Name & " covers " & label.Name)
+                    Next
                 Next
             Next
         End Using
