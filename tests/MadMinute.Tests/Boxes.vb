@@ -40,9 +40,12 @@ Friend Class Boxes
         Return If(n < 20, small(n), tens(n \ 10) & small(n Mod 10).ToLower())
     End Function
 
-    Public Shared Function Part(ByVal form As MadMinute, ByVal name As String) As Control
-        Return form.Controls(name)
-    End Function
+    ''' <summary>Puts numbers on problem k's labels and an answer in its box.</summary>
+    Public Shared Sub Problem(ByVal form As MadMinute, ByVal k As Integer, ByVal top As String, ByVal bottom As String, Optional ByVal answer As String = "")
+        form.Controls("lblTopNum" & Word(k)).Text = top
+        form.Controls("lblBtmNum" & Word(k)).Text = bottom
+        form.Controls("txtAnswer" & Word(k)).Text = answer
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()

@@ -8,7 +8,7 @@ Friend Module Child
     <STAThread()>
     Sub Main(ByVal args() As String)
         Dim scene = args(0)
-        Dim boxes As New Boxes(If(scene = "no", DialogResult.No, DialogResult.Yes), DialogResult.Yes)
+        Dim boxes As New Boxes(If(scene = "no", DialogResult.No, DialogResult.Yes), If(scene = "stop", DialogResult.Yes, DialogResult.OK))
         AddHandler boxes.Up, Sub(n) Console.WriteLine("box {0}: {1}", n, State(Boxes.Drill()))
         Dim act As New Timer With {.Interval = 50}
         Dim form As MadMinute = Nothing
@@ -38,15 +38,13 @@ Friend Module Child
     Sub Fill(ByVal form As MadMinute)
         For k = 1 To 30
             Dim top = If(k = 30, 0, k Mod 9 + 1), bottom = (k * 7) Mod 9 + 1
-            Boxes.Part(form, "lblTopNum" & Boxes.Word(k)).Text = CStr(top)
-            Boxes.Part(form, "lblBtmNum" & Boxes.Word(k)).Text = CStr(bottom)
-            Boxes.Part(form, "txtAnswer" & Boxes.Word(k)).Text = If(k <= 27, CStr(top * bottom), If(k = 28, CStr(top * bottom + 1), ""))
+            Boxes.Problem(form, k, CStr(top), CStr(bottom), If(k <= 27, CStr(top * bottom), If(k = 28, CStr(top * bottom + 1), "")))
         Next
     End Sub
 
     Function State(ByVal form As MadMinute) As String
         If form Is Nothing Then Return ""
-        Dim answers = Enumerable.Range(1, 30).Select(Function(k) Boxes.Part(form, "txtAnswer" & Boxes.Word(k)).Text)
+        Dim answers = Enumerable.Range(1, 30).Select(Function(k) form.Controls("txtAnswer" & Boxes.Word(k)).Text)
         Return String.Format("score={0} answers={1} status={2}", form.TotalScore, String.Join(",", answers), form.txtTestActiveStat.Text)
     End Function
 

@@ -4,7 +4,7 @@
 Public Class JobTests
 
     Private Shared Function Numbers(ByVal form As MadMinute) As String()
-        Return Enumerable.Range(1, 30).SelectMany(Function(k) {Boxes.Part(form, "lblTopNum" & Boxes.Word(k)).Text, Boxes.Part(form, "lblBtmNum" & Boxes.Word(k)).Text}).ToArray()
+        Return Enumerable.Range(1, 30).SelectMany(Function(k) {form.Controls("lblTopNum" & Boxes.Word(k)).Text, form.Controls("lblBtmNum" & Boxes.Word(k)).Text}).ToArray()
     End Function
 
     <Fact>

@@ -2,25 +2,19 @@
 Public Class RuleTests
 
     Private Shared Function Text(ByVal form As MadMinute, ByVal kind As String, ByVal k As Integer) As String
-        Return Boxes.Part(form, kind & Boxes.Word(k)).Text
+        Return form.Controls(kind & Boxes.Word(k)).Text
     End Function
-
-    Private Shared Sub Problem(ByVal form As MadMinute, ByVal k As Integer, ByVal top As String, ByVal bottom As String, Optional ByVal answer As String = "")
-        Boxes.Part(form, "lblTopNum" & Boxes.Word(k)).Text = top
-        Boxes.Part(form, "lblBtmNum" & Boxes.Word(k)).Text = bottom
-        Boxes.Part(form, "txtAnswer" & Boxes.Word(k)).Text = answer
-    End Sub
 
     <Fact>
     Public Sub HandleNullFillsOnlyBlankAnswers()
         Using form As New MadMinute
             For k = 1 To 30
-                Problem(form, k, "3", "4")
+                Boxes.Problem(form, k, "3", "4")
             Next
-            Problem(form, 2, "0", "4")
-            Problem(form, 3, "3", "0")
-            Problem(form, 4, "3", "4", "7")
-            Problem(form, 5, "0", "4", "x")
+            Boxes.Problem(form, 2, "0", "4")
+            Boxes.Problem(form, 3, "3", "0")
+            Boxes.Problem(form, 4, "3", "4", "7")
+            Boxes.Problem(form, 5, "0", "4", "x")
             form.HandleNull()
             Dim filled = Enumerable.Range(1, 30).Select(Function(k) Text(form, "txtAnswer", k)).ToArray()
             Assert.Equal({"0", "99", "99", "7", "x", "0"}, filled.Take(6))
@@ -34,7 +28,7 @@ Public Class RuleTests
     Public Sub DoMathMultipliesEachProblemsOwnLabels()
         Using form As New MadMinute
             For k = 1 To 30
-                Problem(form, k, CStr(k Mod 9 + 1), CStr(k \ 4 + 1))
+                Boxes.Problem(form, k, CStr(k Mod 9 + 1), CStr(k \ 4 + 1))
             Next
             form.DoMath()
             For k = 1 To 30
@@ -48,9 +42,9 @@ Public Class RuleTests
         Using boxes As New Boxes(DialogResult.Yes, DialogResult.OK), form As New MadMinute
             form.Show()
             For k = 1 To 30
-                Problem(form, k, "3", "4", "12")
+                Boxes.Problem(form, k, "3", "4", "12")
             Next
-            Problem(form, 7, "3", "4", "twelve")
+            Boxes.Problem(form, 7, "3", "4", "twelve")
             Assert.Throws(Of InvalidCastException)(Sub() form.cmdDone.PerformClick())
             Assert.Equal(2, boxes.Count)
             Assert.Equal(0, form.TotalScore)
@@ -62,9 +56,9 @@ Public Class RuleTests
     Public Sub EachProblemsNumbersStandOverItsAnswerBox()
         Using form As New MadMinute
             For k = 1 To 30
-                Dim top = Boxes.Part(form, "lblTopNum" & Boxes.Word(k))
-                Dim bottom = Boxes.Part(form, "lblBtmNum" & Boxes.Word(k))
-                Dim answer = Boxes.Part(form, "txtAnswer" & Boxes.Word(k))
+                Dim top = form.Controls("lblTopNum" & Boxes.Word(k))
+                Dim bottom = form.Controls("lblBtmNum" & Boxes.Word(k))
+                Dim answer = form.Controls("txtAnswer" & Boxes.Word(k))
                 Assert.InRange(bottom.Top - top.Top, 1, 19)
                 Assert.InRange(answer.Top - bottom.Top, 1, 19)
                 For Each label In {top, bottom}
