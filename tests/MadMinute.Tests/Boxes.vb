@@ -47,6 +47,11 @@ Friend Class Boxes
         form.Controls("txtAnswer" & Word(k)).Text = answer
     End Sub
 
+    ''' <summary>The text of the thirty answer boxes, problem 1 first.</summary>
+    Public Shared Function Typed(ByVal form As MadMinute) As String()
+        Return Enumerable.Range(1, 30).Select(Function(k) form.Controls("txtAnswer" & Word(k)).Text).ToArray()
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
     End Sub

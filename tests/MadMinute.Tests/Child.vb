@@ -44,8 +44,7 @@ Friend Module Child
 
     Function State(ByVal form As MadMinute) As String
         If form Is Nothing Then Return ""
-        Dim answers = Enumerable.Range(1, 30).Select(Function(k) form.Controls("txtAnswer" & Boxes.Word(k)).Text)
-        Return String.Format("score={0} answers={1} status={2}", form.TotalScore, String.Join(",", answers), form.txtTestActiveStat.Text)
+        Return String.Format("score={0} answers={1} status={2}", form.TotalScore, String.Join(",", Boxes.Typed(form)), form.txtTestActiveStat.Text)
     End Function
 
     ''' <summary>Runs a scene in a child process; it must exit with 0 and no exception trace within 30 seconds.</summary>

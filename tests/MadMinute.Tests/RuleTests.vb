@@ -1,10 +1,6 @@
 ''' <summary>The rules that scoring rests on, on a form as the program creates it.</summary>
 Public Class RuleTests
 
-    Private Shared Function Text(ByVal form As MadMinute, ByVal kind As String, ByVal k As Integer) As String
-        Return form.Controls(kind & Boxes.Word(k)).Text
-    End Function
-
     <Fact>
     Public Sub HandleNullFillsOnlyBlankAnswers()
         Using form As New MadMinute
@@ -16,11 +12,11 @@ Public Class RuleTests
             Boxes.Problem(form, 4, "3", "4", "7")
             Boxes.Problem(form, 5, "0", "4", "x")
             form.HandleNull()
-            Dim filled = Enumerable.Range(1, 30).Select(Function(k) Text(form, "txtAnswer", k)).ToArray()
+            Dim filled = Boxes.Typed(form)
             Assert.Equal({"0", "99", "99", "7", "x", "0"}, filled.Take(6))
             Assert.All(filled.Skip(5), Sub(a) Assert.Equal("0", a))
             form.HandleNull()
-            Assert.Equal(filled, Enumerable.Range(1, 30).Select(Function(k) Text(form, "txtAnswer", k)))
+            Assert.Equal(filled, Boxes.Typed(form))
         End Using
     End Sub
 
