@@ -107,136 +107,134 @@ Partial Public Class MadMinute
             LParse = "Paused."
         End If
         txtTestActiveStat.Text = LParse
-        ' Must stay before the Byte conversions below, which cannot accept empty text.
+        ' Fills the blank boxes before they are copied and scored below.
         HandleNull()
-        ' Each answer is converted to a Byte (0 to 255). Text that is not numeric throws
-        ' InvalidCastException, and a value above 255 throws OverflowException. Either one leaves
-        ' the handler before any scoring.
-        Dim StuAnsOne As Byte = txtAnswerOne.Text
-        Dim StuAnsTwo As Byte = txtAnswerTwo.Text
-        Dim StuAnsThree As Byte = txtAnswerThree.Text
-        Dim StuAnsFour As Byte = txtAnswerFour.Text
-        Dim StuAnsFive As Byte = txtAnswerFive.Text
-        Dim StuAnsSix As Byte = txtAnswerSix.Text
-        Dim StuAnsSeven As Byte = txtAnswerSeven.Text
-        Dim StuAnsEight As Byte = txtAnswerEight.Text
-        Dim StuAnsNine As Byte = txtAnswerNine.Text
-        Dim StuAnsTen As Byte = txtAnswerTen.Text
-        Dim StuAnsEleven As Byte = txtAnswerEleven.Text
-        Dim StuAnsTwelve As Byte = txtAnswerTwelve.Text
-        Dim StuAnsThirteen As Byte = txtAnswerThirteen.Text
-        Dim StuAnsFourteen As Byte = txtAnswerFourteen.Text
-        Dim StuAnsfifteen As Byte = txtAnswerfifteen.Text
-        Dim StuAnsSixteen As Byte = txtAnswerSixteen.Text
-        Dim StuAnsSeventeen As Byte = txtAnswerSeventeen.Text
-        Dim StuAnsEighteen As Byte = txtAnswerEighteen.Text
-        Dim StuAnsNineteen As Byte = txtAnswerNineteen.Text
-        Dim StuAnsTwenty As Byte = txtAnswerTwenty.Text
-        Dim StuAnsTwentyone As Byte = txtAnswerTwentyone.Text
-        Dim StuAnsTwentytwo As Byte = txtAnswerTwentytwo.Text
-        Dim StuAnsTwentythree As Byte = txtAnswerTwentythree.Text
-        Dim StuAnsTwentyfour As Byte = txtAnswerTwentyfour.Text
-        Dim StuAnsTwentyfive As Byte = txtAnswerTwentyfive.Text
-        Dim StuAnsTwentysix As Byte = txtAnswerTwentysix.Text
-        Dim StuAnsTwentyseven As Byte = txtAnswerTwentyseven.Text
-        Dim StuAnsTwentyeight As Byte = txtAnswerTwentyeight.Text
-        Dim StuAnsTwentynine As Byte = txtAnswerTwentynine.Text
-        Dim StuAnsThirty As Byte = txtAnswerThirty.Text
+        ' Each answer is copied as typed; no conversion is made here, so no entry can throw.
+        Dim StuAnsOne As String = txtAnswerOne.Text
+        Dim StuAnsTwo As String = txtAnswerTwo.Text
+        Dim StuAnsThree As String = txtAnswerThree.Text
+        Dim StuAnsFour As String = txtAnswerFour.Text
+        Dim StuAnsFive As String = txtAnswerFive.Text
+        Dim StuAnsSix As String = txtAnswerSix.Text
+        Dim StuAnsSeven As String = txtAnswerSeven.Text
+        Dim StuAnsEight As String = txtAnswerEight.Text
+        Dim StuAnsNine As String = txtAnswerNine.Text
+        Dim StuAnsTen As String = txtAnswerTen.Text
+        Dim StuAnsEleven As String = txtAnswerEleven.Text
+        Dim StuAnsTwelve As String = txtAnswerTwelve.Text
+        Dim StuAnsThirteen As String = txtAnswerThirteen.Text
+        Dim StuAnsFourteen As String = txtAnswerFourteen.Text
+        Dim StuAnsfifteen As String = txtAnswerfifteen.Text
+        Dim StuAnsSixteen As String = txtAnswerSixteen.Text
+        Dim StuAnsSeventeen As String = txtAnswerSeventeen.Text
+        Dim StuAnsEighteen As String = txtAnswerEighteen.Text
+        Dim StuAnsNineteen As String = txtAnswerNineteen.Text
+        Dim StuAnsTwenty As String = txtAnswerTwenty.Text
+        Dim StuAnsTwentyone As String = txtAnswerTwentyone.Text
+        Dim StuAnsTwentytwo As String = txtAnswerTwentytwo.Text
+        Dim StuAnsTwentythree As String = txtAnswerTwentythree.Text
+        Dim StuAnsTwentyfour As String = txtAnswerTwentyfour.Text
+        Dim StuAnsTwentyfive As String = txtAnswerTwentyfive.Text
+        Dim StuAnsTwentysix As String = txtAnswerTwentysix.Text
+        Dim StuAnsTwentyseven As String = txtAnswerTwentyseven.Text
+        Dim StuAnsTwentyeight As String = txtAnswerTwentyeight.Text
+        Dim StuAnsTwentynine As String = txtAnswerTwentynine.Text
+        Dim StuAnsThirty As String = txtAnswerThirty.Text
         ' Products are taken only now, after the timer stops, so they match the problems on screen
         ' when Done was pressed.
         DoMath()
-        ' Scoring compares against the text as typed, not against the Byte copies above. Each
-        ' match adds one, so each problem counts at most once.
-        If AnsOne = txtAnswerOne.Text Then
+        ' Scoring compares against the text as typed, not against the copies above. Text that is
+        ' not a number counts as wrong. Each match adds one, so each problem counts at most once.
+        If IsNumeric(txtAnswerOne.Text) AndAlso AnsOne = txtAnswerOne.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwo = txtAnswerTwo.Text Then
+        If IsNumeric(txtAnswerTwo.Text) AndAlso AnsTwo = txtAnswerTwo.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThree = txtAnswerThree.Text Then
+        If IsNumeric(txtAnswerThree.Text) AndAlso AnsThree = txtAnswerThree.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFour = txtAnswerFour.Text Then
+        If IsNumeric(txtAnswerFour.Text) AndAlso AnsFour = txtAnswerFour.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFive = txtAnswerFive.Text Then
+        If IsNumeric(txtAnswerFive.Text) AndAlso AnsFive = txtAnswerFive.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSix = txtAnswerSix.Text Then
+        If IsNumeric(txtAnswerSix.Text) AndAlso AnsSix = txtAnswerSix.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSeven = txtAnswerSeven.Text Then
+        If IsNumeric(txtAnswerSeven.Text) AndAlso AnsSeven = txtAnswerSeven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEight = txtAnswerEight.Text Then
+        If IsNumeric(txtAnswerEight.Text) AndAlso AnsEight = txtAnswerEight.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsNine = txtAnswerNine.Text Then
+        If IsNumeric(txtAnswerNine.Text) AndAlso AnsNine = txtAnswerNine.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTen = txtAnswerTen.Text Then
+        If IsNumeric(txtAnswerTen.Text) AndAlso AnsTen = txtAnswerTen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEleven = txtAnswerEleven.Text Then
+        If IsNumeric(txtAnswerEleven.Text) AndAlso AnsEleven = txtAnswerEleven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwelve = txtAnswerTwelve.Text Then
+        If IsNumeric(txtAnswerTwelve.Text) AndAlso AnsTwelve = txtAnswerTwelve.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThirteen = txtAnswerThirteen.Text Then
+        If IsNumeric(txtAnswerThirteen.Text) AndAlso AnsThirteen = txtAnswerThirteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFourteen = txtAnswerFourteen.Text Then
+        If IsNumeric(txtAnswerFourteen.Text) AndAlso AnsFourteen = txtAnswerFourteen.Text Then
             TotalScore = TotalScore + 1
         End If
         ' This text box's name uses a lower-case "fifteen" and the answer field uses "Fifteen", so
         ' a rename has to follow each spelling.
-        If AnsFifteen = txtAnswerfifteen.Text Then
+        If IsNumeric(txtAnswerfifteen.Text) AndAlso AnsFifteen = txtAnswerfifteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSixteen = txtAnswerSixteen.Text Then
+        If IsNumeric(txtAnswerSixteen.Text) AndAlso AnsSixteen = txtAnswerSixteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSeventeen = txtAnswerSeventeen.Text Then
+        If IsNumeric(txtAnswerSeventeen.Text) AndAlso AnsSeventeen = txtAnswerSeventeen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEighteen = txtAnswerEighteen.Text Then
+        If IsNumeric(txtAnswerEighteen.Text) AndAlso AnsEighteen = txtAnswerEighteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsNineteen = txtAnswerNineteen.Text Then
+        If IsNumeric(txtAnswerNineteen.Text) AndAlso AnsNineteen = txtAnswerNineteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwenty = txtAnswerTwenty.Text Then
+        If IsNumeric(txtAnswerTwenty.Text) AndAlso AnsTwenty = txtAnswerTwenty.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyone = txtAnswerTwentyone.Text Then
+        If IsNumeric(txtAnswerTwentyone.Text) AndAlso AnsTwentyone = txtAnswerTwentyone.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentytwo = txtAnswerTwentytwo.Text Then
+        If IsNumeric(txtAnswerTwentytwo.Text) AndAlso AnsTwentytwo = txtAnswerTwentytwo.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentythree = txtAnswerTwentythree.Text Then
+        If IsNumeric(txtAnswerTwentythree.Text) AndAlso AnsTwentythree = txtAnswerTwentythree.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyfour = txtAnswerTwentyfour.Text Then
+        If IsNumeric(txtAnswerTwentyfour.Text) AndAlso AnsTwentyfour = txtAnswerTwentyfour.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyfive = txtAnswerTwentyfive.Text Then
+        If IsNumeric(txtAnswerTwentyfive.Text) AndAlso AnsTwentyfive = txtAnswerTwentyfive.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentysix = txtAnswerTwentysix.Text Then
+        If IsNumeric(txtAnswerTwentysix.Text) AndAlso AnsTwentysix = txtAnswerTwentysix.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyseven = txtAnswerTwentyseven.Text Then
+        If IsNumeric(txtAnswerTwentyseven.Text) AndAlso AnsTwentyseven = txtAnswerTwentyseven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyeight = txtAnswerTwentyeight.Text Then
+        If IsNumeric(txtAnswerTwentyeight.Text) AndAlso AnsTwentyeight = txtAnswerTwentyeight.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentynine = txtAnswerTwentynine.Text Then
+        If IsNumeric(txtAnswerTwentynine.Text) AndAlso AnsTwentynine = txtAnswerTwentynine.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThirty = txtAnswerThirty.Text Then
+        If IsNumeric(txtAnswerThirty.Text) AndAlso AnsThirty = txtAnswerThirty.Text Then
             TotalScore = TotalScore + 1
         End If
         ' This handler is never reset, so TotalScore holds the running total. Starting from 0 it

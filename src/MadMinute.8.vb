@@ -232,44 +232,42 @@ Partial Public Class MadMinute
 #End Region
 
 #Region "Add answers"
-        ' Every answer box is non-empty by now, so none of these conversions sees "". Text that is
-        ' not a number throws InvalidCastException, and a value below 0 or above 255 throws
-        ' OverflowException, before any point is counted. A fractional entry is rounded to a whole
-        ' byte.
-        Dim InTextAns1 As Byte = txtAnswerOne.Text
-        Dim InTextAns2 As Byte = txtAnswerTwo.Text
-        Dim InTextAns3 As Byte = txtAnswerThree.Text
-        Dim InTextAns4 As Byte = txtAnswerFour.Text
-        Dim InTextAns5 As Byte = txtAnswerFive.Text
-        Dim InTextAns6 As Byte = txtAnswerSix.Text
-        Dim InTextAns7 As Byte = txtAnswerSeven.Text
-        Dim InTextAns8 As Byte = txtAnswerEight.Text
-        Dim InTextAns9 As Byte = txtAnswerNine.Text
-        Dim InTextAns10 As Byte = txtAnswerTen.Text
-        Dim InTextAns11 As Byte = txtAnswerEleven.Text
-        Dim InTextAns12 As Byte = txtAnswerTwelve.Text
-        Dim InTextAns13 As Byte = txtAnswerThirteen.Text
-        Dim InTextAns14 As Byte = txtAnswerFourteen.Text
-        Dim InTextAns15 As Byte = txtAnswerfifteen.Text
-        Dim InTextAns16 As Byte = txtAnswerSixteen.Text
-        Dim InTextAns17 As Byte = txtAnswerSeventeen.Text
-        Dim InTextAns18 As Byte = txtAnswerEighteen.Text
-        Dim InTextAns19 As Byte = txtAnswerNineteen.Text
-        Dim InTextAns20 As Byte = txtAnswerTwenty.Text
-        Dim InTextAns21 As Byte = txtAnswerTwentyone.Text
-        Dim InTextAns22 As Byte = txtAnswerTwentytwo.Text
-        Dim InTextAns23 As Byte = txtAnswerTwentythree.Text
-        Dim InTextAns24 As Byte = txtAnswerTwentyfour.Text
-        Dim InTextAns25 As Byte = txtAnswerTwentyfive.Text
-        Dim InTextAns26 As Byte = txtAnswerTwentysix.Text
-        Dim InTextAns27 As Byte = txtAnswerTwentyseven.Text
-        Dim InTextAns28 As Byte = txtAnswerTwentyeight.Text
-        Dim InTextAns29 As Byte = txtAnswerTwentynine.Text
-        Dim InTextAns30 As Byte = txtAnswerThirty.Text
+        ' Every answer box is non-empty by now. Each is copied as typed; no conversion is made
+        ' here, so no entry can throw.
+        Dim InTextAns1 As String = txtAnswerOne.Text
+        Dim InTextAns2 As String = txtAnswerTwo.Text
+        Dim InTextAns3 As String = txtAnswerThree.Text
+        Dim InTextAns4 As String = txtAnswerFour.Text
+        Dim InTextAns5 As String = txtAnswerFive.Text
+        Dim InTextAns6 As String = txtAnswerSix.Text
+        Dim InTextAns7 As String = txtAnswerSeven.Text
+        Dim InTextAns8 As String = txtAnswerEight.Text
+        Dim InTextAns9 As String = txtAnswerNine.Text
+        Dim InTextAns10 As String = txtAnswerTen.Text
+        Dim InTextAns11 As String = txtAnswerEleven.Text
+        Dim InTextAns12 As String = txtAnswerTwelve.Text
+        Dim InTextAns13 As String = txtAnswerThirteen.Text
+        Dim InTextAns14 As String = txtAnswerFourteen.Text
+        Dim InTextAns15 As String = txtAnswerfifteen.Text
+        Dim InTextAns16 As String = txtAnswerSixteen.Text
+        Dim InTextAns17 As String = txtAnswerSeventeen.Text
+        Dim InTextAns18 As String = txtAnswerEighteen.Text
+        Dim InTextAns19 As String = txtAnswerNineteen.Text
+        Dim InTextAns20 As String = txtAnswerTwenty.Text
+        Dim InTextAns21 As String = txtAnswerTwentyone.Text
+        Dim InTextAns22 As String = txtAnswerTwentytwo.Text
+        Dim InTextAns23 As String = txtAnswerTwentythree.Text
+        Dim InTextAns24 As String = txtAnswerTwentyfour.Text
+        Dim InTextAns25 As String = txtAnswerTwentyfive.Text
+        Dim InTextAns26 As String = txtAnswerTwentysix.Text
+        Dim InTextAns27 As String = txtAnswerTwentyseven.Text
+        Dim InTextAns28 As String = txtAnswerTwentyeight.Text
+        Dim InTextAns29 As String = txtAnswerTwentynine.Text
+        Dim InTextAns30 As String = txtAnswerThirty.Text
 
         ' Each label pair is converted to numbers and multiplied, so 7 and 8 give 56. The
-        ' comparisons below check the typed text against this product, not against the bytes
-        ' converted above.
+        ' comparisons below check the typed text against this product, not against the copies
+        ' above, and count text that is not a number as wrong.
         AnsOne = lblTopNumOne.Text * lblBtmNumOne.Text
         AnsTwo = lblTopNumTwo.Text * lblBtmNumTwo.Text
         AnsThree = lblTopNumThree.Text * lblBtmNumThree.Text
@@ -304,94 +302,94 @@ Partial Public Class MadMinute
         ' Each match adds exactly one, so after all thirty checks TotalScore ends between its
         ' starting value and that value plus 30. It is not reset in this method, so it must be 0
         ' on entry for the messages below to describe this test.
-        If AnsOne = txtAnswerOne.Text Then
+        If IsNumeric(txtAnswerOne.Text) AndAlso AnsOne = txtAnswerOne.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwo = txtAnswerTwo.Text Then
+        If IsNumeric(txtAnswerTwo.Text) AndAlso AnsTwo = txtAnswerTwo.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThree = txtAnswerThree.Text Then
+        If IsNumeric(txtAnswerThree.Text) AndAlso AnsThree = txtAnswerThree.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFour = txtAnswerFour.Text Then
+        If IsNumeric(txtAnswerFour.Text) AndAlso AnsFour = txtAnswerFour.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFive = txtAnswerFive.Text Then
+        If IsNumeric(txtAnswerFive.Text) AndAlso AnsFive = txtAnswerFive.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSix = txtAnswerSix.Text Then
+        If IsNumeric(txtAnswerSix.Text) AndAlso AnsSix = txtAnswerSix.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSeven = txtAnswerSeven.Text Then
+        If IsNumeric(txtAnswerSeven.Text) AndAlso AnsSeven = txtAnswerSeven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEight = txtAnswerEight.Text Then
+        If IsNumeric(txtAnswerEight.Text) AndAlso AnsEight = txtAnswerEight.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsNine = txtAnswerNine.Text Then
+        If IsNumeric(txtAnswerNine.Text) AndAlso AnsNine = txtAnswerNine.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTen = txtAnswerTen.Text Then
+        If IsNumeric(txtAnswerTen.Text) AndAlso AnsTen = txtAnswerTen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEleven = txtAnswerEleven.Text Then
+        If IsNumeric(txtAnswerEleven.Text) AndAlso AnsEleven = txtAnswerEleven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwelve = txtAnswerTwelve.Text Then
+        If IsNumeric(txtAnswerTwelve.Text) AndAlso AnsTwelve = txtAnswerTwelve.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThirteen = txtAnswerThirteen.Text Then
+        If IsNumeric(txtAnswerThirteen.Text) AndAlso AnsThirteen = txtAnswerThirteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFourteen = txtAnswerFourteen.Text Then
+        If IsNumeric(txtAnswerFourteen.Text) AndAlso AnsFourteen = txtAnswerFourteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsFifteen = txtAnswerfifteen.Text Then
+        If IsNumeric(txtAnswerfifteen.Text) AndAlso AnsFifteen = txtAnswerfifteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSixteen = txtAnswerSixteen.Text Then
+        If IsNumeric(txtAnswerSixteen.Text) AndAlso AnsSixteen = txtAnswerSixteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsSeventeen = txtAnswerSeventeen.Text Then
+        If IsNumeric(txtAnswerSeventeen.Text) AndAlso AnsSeventeen = txtAnswerSeventeen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsEighteen = txtAnswerEighteen.Text Then
+        If IsNumeric(txtAnswerEighteen.Text) AndAlso AnsEighteen = txtAnswerEighteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsNineteen = txtAnswerNineteen.Text Then
+        If IsNumeric(txtAnswerNineteen.Text) AndAlso AnsNineteen = txtAnswerNineteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwenty = txtAnswerTwenty.Text Then
+        If IsNumeric(txtAnswerTwenty.Text) AndAlso AnsTwenty = txtAnswerTwenty.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyone = txtAnswerTwentyone.Text Then
+        If IsNumeric(txtAnswerTwentyone.Text) AndAlso AnsTwentyone = txtAnswerTwentyone.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentytwo = txtAnswerTwentytwo.Text Then
+        If IsNumeric(txtAnswerTwentytwo.Text) AndAlso AnsTwentytwo = txtAnswerTwentytwo.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentythree = txtAnswerTwentythree.Text Then
+        If IsNumeric(txtAnswerTwentythree.Text) AndAlso AnsTwentythree = txtAnswerTwentythree.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyfour = txtAnswerTwentyfour.Text Then
+        If IsNumeric(txtAnswerTwentyfour.Text) AndAlso AnsTwentyfour = txtAnswerTwentyfour.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyfive = txtAnswerTwentyfive.Text Then
+        If IsNumeric(txtAnswerTwentyfive.Text) AndAlso AnsTwentyfive = txtAnswerTwentyfive.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentysix = txtAnswerTwentysix.Text Then
+        If IsNumeric(txtAnswerTwentysix.Text) AndAlso AnsTwentysix = txtAnswerTwentysix.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyseven = txtAnswerTwentyseven.Text Then
+        If IsNumeric(txtAnswerTwentyseven.Text) AndAlso AnsTwentyseven = txtAnswerTwentyseven.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentyeight = txtAnswerTwentyeight.Text Then
+        If IsNumeric(txtAnswerTwentyeight.Text) AndAlso AnsTwentyeight = txtAnswerTwentyeight.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsTwentynine = txtAnswerTwentynine.Text Then
+        If IsNumeric(txtAnswerTwentynine.Text) AndAlso AnsTwentynine = txtAnswerTwentynine.Text Then
             TotalScore = TotalScore + 1
         End If
-        If AnsThirty = txtAnswerThirty.Text Then
+        If IsNumeric(txtAnswerThirty.Text) AndAlso AnsThirty = txtAnswerThirty.Text Then
             TotalScore = TotalScore + 1
         End If
 

@@ -32,13 +32,14 @@ Friend Module Child
     End Sub
 
     ''' <summary>
-    ''' Known numbers on the labels; problems 1 to 27 answered right, 28 wrong, 29 and 30 left
-    ''' blank, and problem 30 has a 0 on top. So 27 are right.
+    ''' Known numbers on the labels; problems 1 to 25 answered right, 26 to 28 answered with only
+    ''' spaces, a number above 255 and a word, 29 and 30 left blank, and problem 30 has a 0 on top.
+    ''' So 25 are right.
     ''' </summary>
     Sub Fill(ByVal form As MadMinute)
         For k = 1 To 30
             Dim top = If(k = 30, 0, k Mod 9 + 1), bottom = (k * 7) Mod 9 + 1
-            Boxes.Problem(form, k, CStr(top), CStr(bottom), If(k <= 27, CStr(top * bottom), If(k = 28, CStr(top * bottom + 1), "")))
+            Boxes.Problem(form, k, CStr(top), CStr(bottom), If(k <= 25, CStr(top * bottom), If(k <= 28, {"  ", "300", "twelve"}(k - 26), "")))
         Next
     End Sub
 

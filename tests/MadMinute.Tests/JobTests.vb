@@ -28,7 +28,7 @@ Public Class JobTests
         Assert.StartsWith("box 1: ", lines(0))
     End Sub
 
-    ''' <summary>I'm Done!, Finish > I'm Done! and the end of the minute all score the same way.</summary>
+    ''' <summary>I'm Done!, Finish > I'm Done! and the end of the minute all score the same way, an answer that is no number as wrong.</summary>
     <Theory>
     <InlineData("done")>
     <InlineData("menu-done")>
@@ -37,9 +37,9 @@ Public Class JobTests
         Dim lines = Child.Run(scene)
         Assert.Equal(5, lines.Length)
         Assert.Equal("shown", lines(1))
-        Assert.StartsWith("box 3: score=27 answers=", lines(3))
-        Assert.EndsWith(",0,99 status=Paused.", lines(3))
-        Assert.StartsWith("box 4: score=27 ", lines(4))
+        Assert.StartsWith("box 3: score=25 answers=", lines(3))
+        Assert.EndsWith(",  ,300,twelve,0,99 status=Paused.", lines(3))
+        Assert.StartsWith("box 4: score=25 ", lines(4))
     End Sub
 
     <Fact>

@@ -33,20 +33,6 @@ Public Class RuleTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub AnswerThatIsNoNumberStopsDoneBeforeScoring()
-        Using boxes As New Boxes(DialogResult.Yes, DialogResult.OK), form As New MadMinute
-            form.Show()
-            For k = 1 To 30
-                Boxes.Problem(form, k, "3", "4", "12")
-            Next
-            Boxes.Problem(form, 7, "3", "4", "twelve")
-            Assert.Throws(Of InvalidCastException)(Sub() form.cmdDone.PerformClick())
-            Assert.Equal(2, boxes.Count)
-            Assert.Equal(0, form.TotalScore)
-        End Using
-    End Sub
-
     ''' <summary>Each problem's two numbers stand over its own answer box, drawn whole: tall enough and not under an X sign.</summary>
     <Fact>
     Public Sub EachProblemsNumbersStandOverItsAnswerBox()
