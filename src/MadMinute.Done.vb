@@ -124,7 +124,7 @@ Partial Public Class MadMinute
         Dim StuAnsTwelve As String = txtAnswerTwelve.Text
         Dim StuAnsThirteen As String = txtAnswerThirteen.Text
         Dim StuAnsFourteen As String = txtAnswerFourteen.Text
-        Dim StuAnsfifteen As String = txtAnswerfifteen.Text
+        Dim StuAnsFifteen As String = txtAnswerFifteen.Text
         Dim StuAnsSixteen As String = txtAnswerSixteen.Text
         Dim StuAnsSeventeen As String = txtAnswerSeventeen.Text
         Dim StuAnsEighteen As String = txtAnswerEighteen.Text
@@ -187,9 +187,7 @@ Partial Public Class MadMinute
         If IsNumeric(txtAnswerFourteen.Text) AndAlso AnsFourteen = txtAnswerFourteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        ' This text box's name uses a lower-case "fifteen" and the answer field uses "Fifteen", so
-        ' a rename has to follow each spelling.
-        If IsNumeric(txtAnswerfifteen.Text) AndAlso AnsFifteen = txtAnswerfifteen.Text Then
+        If IsNumeric(txtAnswerFifteen.Text) AndAlso AnsFifteen = txtAnswerFifteen.Text Then
             TotalScore = TotalScore + 1
         End If
         If IsNumeric(txtAnswerSixteen.Text) AndAlso AnsSixteen = txtAnswerSixteen.Text Then

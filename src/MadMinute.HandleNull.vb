@@ -57,8 +57,8 @@ Partial Public Class MadMinute
         If txtAnswerFourteen.Text = "" And lblTopNumFourteen.Text <> 0 And lblBtmNumFourteen.Text <> 0 Then
             txtAnswerFourteen.Text = CStr(0)
         End If
-        If txtAnswerfifteen.Text = "" And lblTopNumFifteen.Text <> 0 And lblBtmNumFifteen.Text <> 0 Then
-            txtAnswerfifteen.Text = CStr(0)
+        If txtAnswerFifteen.Text = "" And lblTopNumFifteen.Text <> 0 And lblBtmNumFifteen.Text <> 0 Then
+            txtAnswerFifteen.Text = CStr(0)
         End If
         If txtAnswerSixteen.Text = "" And lblTopNumSixteen.Text <> 0 And lblBtmNumSixteen.Text <> 0 Then
             txtAnswerSixteen.Text = CStr(0)
@@ -156,8 +156,8 @@ Partial Public Class MadMinute
         If txtAnswerFourteen.Text = "" And lblTopNumFourteen.Text = 0 Or txtAnswerFourteen.Text = "" And lblBtmNumFourteen.Text = 0 Then
             txtAnswerFourteen.Text = CStr(99)
         End If
-        If txtAnswerfifteen.Text = "" And lblTopNumFifteen.Text = 0 Or txtAnswerfifteen.Text = "" And lblBtmNumFifteen.Text = 0 Then
-            txtAnswerfifteen.Text = CStr(99)
+        If txtAnswerFifteen.Text = "" And lblTopNumFifteen.Text = 0 Or txtAnswerFifteen.Text = "" And lblBtmNumFifteen.Text = 0 Then
+            txtAnswerFifteen.Text = CStr(99)
         End If
         If txtAnswerSixteen.Text = "" And lblTopNumSixteen.Text = 0 Or txtAnswerSixteen.Text = "" And lblBtmNumSixteen.Text = 0 Then
             txtAnswerSixteen.Text = CStr(99)

@@ -72,7 +72,7 @@ Partial Public Class MadMinute
         Me.Label8 = New System.Windows.Forms.Label
         Me.txtAnswerFourteen = New System.Windows.Forms.TextBox
         Me.Label10 = New System.Windows.Forms.Label
-        Me.txtAnswerfifteen = New System.Windows.Forms.TextBox
+        Me.txtAnswerFifteen = New System.Windows.Forms.TextBox
         Me.lblBtmNumSixteen = New System.Windows.Forms.Label
         Me.lblTopNumSeventeen = New System.Windows.Forms.Label
         Me.lblBtmNumSeventeen = New System.Windows.Forms.Label
@@ -644,14 +644,14 @@ Partial Public Class MadMinute
         Me.Label10.TabIndex = 0
         Me.Label10.Text = "X"
         '
-        'txtAnswerfifteen
+        'txtAnswerFifteen
         '
-        Me.txtAnswerfifteen.Location = New System.Drawing.Point(376, 165)
-        Me.txtAnswerfifteen.MaxLength = 2
-        Me.txtAnswerfifteen.Name = "txtAnswerfifteen"
-        Me.txtAnswerfifteen.Size = New System.Drawing.Size(30, 20)
-        Me.txtAnswerfifteen.TabIndex = 15
-        Me.txtAnswerfifteen.Text = ""
+        Me.txtAnswerFifteen.Location = New System.Drawing.Point(376, 165)
+        Me.txtAnswerFifteen.MaxLength = 2
+        Me.txtAnswerFifteen.Name = "txtAnswerFifteen"
+        Me.txtAnswerFifteen.Size = New System.Drawing.Size(30, 20)
+        Me.txtAnswerFifteen.TabIndex = 15
+        Me.txtAnswerFifteen.Text = ""
         '
         'lblBtmNumSixteen
         '
@@ -1164,7 +1164,7 @@ Partial Public Class MadMinute
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.CancelButton = Me.cmdStop
         Me.ClientSize = New System.Drawing.Size(844, 404)
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label24, Me.txtAnswerThirty, Me.txtAnswerTwentynine, Me.Label23, Me.txtAnswerTwentyeight, Me.Label22, Me.txtAnswerTwentyseven, Me.Label19, Me.txtAnswerTwentysix, Me.Label18, Me.txtAnswerTwentyfive, Me.Label20, Me.txtAnswerTwentyfour, Me.Label21, Me.txtAnswerTwentythree, Me.Label17, Me.txtAnswerTwentytwo, Me.Label16, Me.txtAnswerTwentyone, Me.Label15, Me.txtAnswerTwenty, Me.Label14, Me.Label13, Me.txtAnswerNineteen, Me.txtAnswerEighteen, Me.Label12, Me.Label11, Me.txtAnswerSeventeen, Me.Label9, Me.txtAnswerSixteen, Me.lblTopNumSixteen, Me.lblBtmNumTwentyone, Me.lblTopNumTwentyone, Me.lblTopNumThirty, Me.lblBtmNumThirty, Me.lblBtmNumTwentynine, Me.lblTopNumTwentynine, Me.lblBtmNumTwentyeight, Me.lblBtmNumTwentytwo, Me.lblTopNumTwentytwo, Me.lblTopNumTwentysix, Me.lblBtmNumTwentyseven, Me.lblTopNumTwentyeight, Me.lblTopNumTwentyfour, Me.lblTopNumTwentythree, Me.lblBtmNumTwentythree, Me.lblBtmNumTwentyfour, Me.lblTopNumTwentyfive, Me.lblBtmNumTwenty, Me.lblBtmNumTwentyfive, Me.lblTopNumTwentyseven, Me.lblBtmNumTwentysix, Me.lblTopNumNineteen, Me.lblTopNumTwenty, Me.lblBtmNumNineteen, Me.lblBtmNumEighteen, Me.lblTopNumEighteen, Me.lblBtmNumSeventeen, Me.lblTopNumSeventeen, Me.lblBtmNumSixteen, Me.txtAnswerfifteen, Me.Label10, Me.txtAnswerFourteen, Me.Label8, Me.txtAnswerThirteen, Me.Label7, Me.txtAnswerTwelve, Me.Label5, Me.txtAnswerEleven, Me.Label4, Me.txtAnswerTen, Me.Label3, Me.txtAnswerNine, Me.Label2, Me.Label36, Me.Label35, Me.Label34, Me.Label33, Me.Label32, Me.Label31, Me.Label6, Me.Label1, Me.txtAnswerEight, Me.txtAnswerSeven, Me.txtAnswerSix, Me.lblTestActive, Me.txtAnswerFive, Me.txtAnswerFour, Me.txtAnswerThree, Me.txtAnswerTwo, Me.txtAnswerOne, Me.lblTopNumFive, Me.lblBtmNumOne, Me.lblBtmNumFourteen, Me.lblBtmNumFifteen, Me.lblTopNumFifteen, Me.lblBtmNumNine, Me.lblBtmNumEight, Me.lblTopNumTen, Me.lblBtmNumTen, Me.lblTopNumThirteen, Me.lblBtmNumTwelve, Me.lblBtmNumThirteen, Me.lblTopNumFourteen, Me.lblTopNumNine, Me.lblTopNumEight, Me.lblBtmNumSeven, Me.lblTopNumSeven, Me.lblTopNumSix, Me.lblBtmNumSix, Me.lblTopNumTwelve, Me.lblBtmNumEleven, Me.lblTopNumEleven, Me.lblBtmNumFive, Me.lblBtmNumFour, Me.lblTopNumFour, Me.lblBtmNumThree, Me.lblTopNumThree, Me.lblBtmNumTwo, Me.lblTopNumTwo, Me.lblTopNumOne, Me.txtTestActiveStat, Me.cmdDone, Me.cmdStop})
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label24, Me.txtAnswerThirty, Me.txtAnswerTwentynine, Me.Label23, Me.txtAnswerTwentyeight, Me.Label22, Me.txtAnswerTwentyseven, Me.Label19, Me.txtAnswerTwentysix, Me.Label18, Me.txtAnswerTwentyfive, Me.Label20, Me.txtAnswerTwentyfour, Me.Label21, Me.txtAnswerTwentythree, Me.Label17, Me.txtAnswerTwentytwo, Me.Label16, Me.txtAnswerTwentyone, Me.Label15, Me.txtAnswerTwenty, Me.Label14, Me.Label13, Me.txtAnswerNineteen, Me.txtAnswerEighteen, Me.Label12, Me.Label11, Me.txtAnswerSeventeen, Me.Label9, Me.txtAnswerSixteen, Me.lblTopNumSixteen, Me.lblBtmNumTwentyone, Me.lblTopNumTwentyone, Me.lblTopNumThirty, Me.lblBtmNumThirty, Me.lblBtmNumTwentynine, Me.lblTopNumTwentynine, Me.lblBtmNumTwentyeight, Me.lblBtmNumTwentytwo, Me.lblTopNumTwentytwo, Me.lblTopNumTwentysix, Me.lblBtmNumTwentyseven, Me.lblTopNumTwentyeight, Me.lblTopNumTwentyfour, Me.lblTopNumTwentythree, Me.lblBtmNumTwentythree, Me.lblBtmNumTwentyfour, Me.lblTopNumTwentyfive, Me.lblBtmNumTwenty, Me.lblBtmNumTwentyfive, Me.lblTopNumTwentyseven, Me.lblBtmNumTwentysix, Me.lblTopNumNineteen, Me.lblTopNumTwenty, Me.lblBtmNumNineteen, Me.lblBtmNumEighteen, Me.lblTopNumEighteen, Me.lblBtmNumSeventeen, Me.lblTopNumSeventeen, Me.lblBtmNumSixteen, Me.txtAnswerFifteen, Me.Label10, Me.txtAnswerFourteen, Me.Label8, Me.txtAnswerThirteen, Me.Label7, Me.txtAnswerTwelve, Me.Label5, Me.txtAnswerEleven, Me.Label4, Me.txtAnswerTen, Me.Label3, Me.txtAnswerNine, Me.Label2, Me.Label36, Me.Label35, Me.Label34, Me.Label33, Me.Label32, Me.Label31, Me.Label6, Me.Label1, Me.txtAnswerEight, Me.txtAnswerSeven, Me.txtAnswerSix, Me.lblTestActive, Me.txtAnswerFive, Me.txtAnswerFour, Me.txtAnswerThree, Me.txtAnswerTwo, Me.txtAnswerOne, Me.lblTopNumFive, Me.lblBtmNumOne, Me.lblBtmNumFourteen, Me.lblBtmNumFifteen, Me.lblTopNumFifteen, Me.lblBtmNumNine, Me.lblBtmNumEight, Me.lblTopNumTen, Me.lblBtmNumTen, Me.lblTopNumThirteen, Me.lblBtmNumTwelve, Me.lblBtmNumThirteen, Me.lblTopNumFourteen, Me.lblTopNumNine, Me.lblTopNumEight, Me.lblBtmNumSeven, Me.lblTopNumSeven, Me.lblTopNumSix, Me.lblBtmNumSix, Me.lblTopNumTwelve, Me.lblBtmNumEleven, Me.lblTopNumEleven, Me.lblBtmNumFive, Me.lblBtmNumFour, Me.lblTopNumFour, Me.lblBtmNumThree, Me.lblTopNumThree, Me.lblBtmNumTwo, Me.lblTopNumTwo, Me.lblTopNumOne, Me.txtTestActiveStat, Me.cmdDone, Me.cmdStop})
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Menu = Me.MainMenu1
         Me.MinimizeBox = False

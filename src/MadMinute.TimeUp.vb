@@ -83,8 +83,8 @@ Partial Public Class MadMinute
         If txtAnswerFourteen.Text = "" And lblTopNumFourteen.Text <> 0 And lblBtmNumFourteen.Text <> 0 Then
             txtAnswerFourteen.Text = 0
         End If
-        If txtAnswerfifteen.Text = "" And lblTopNumFifteen.Text <> 0 And lblBtmNumFifteen.Text <> 0 Then
-            txtAnswerfifteen.Text = 0
+        If txtAnswerFifteen.Text = "" And lblTopNumFifteen.Text <> 0 And lblBtmNumFifteen.Text <> 0 Then
+            txtAnswerFifteen.Text = 0
         End If
         If txtAnswerSixteen.Text = "" And lblTopNumSixteen.Text <> 0 And lblBtmNumSixteen.Text <> 0 Then
             txtAnswerSixteen.Text = 0
@@ -180,8 +180,8 @@ Partial Public Class MadMinute
         If txtAnswerFourteen.Text = "" And lblTopNumFourteen.Text = 0 Or txtAnswerFourteen.Text = "" And lblBtmNumFourteen.Text = 0 Then
             txtAnswerFourteen.Text = 99
         End If
-        If txtAnswerfifteen.Text = "" And lblTopNumFifteen.Text = 0 Or txtAnswerfifteen.Text = "" And lblBtmNumFifteen.Text = 0 Then
-            txtAnswerfifteen.Text = 99
+        If txtAnswerFifteen.Text = "" And lblTopNumFifteen.Text = 0 Or txtAnswerFifteen.Text = "" And lblBtmNumFifteen.Text = 0 Then
+            txtAnswerFifteen.Text = 99
         End If
         If txtAnswerSixteen.Text = "" And lblTopNumSixteen.Text = 0 Or txtAnswerSixteen.Text = "" And lblBtmNumSixteen.Text = 0 Then
             txtAnswerSixteen.Text = 99
@@ -248,7 +248,7 @@ Partial Public Class MadMinute
         Dim InTextAns12 As String = txtAnswerTwelve.Text
         Dim InTextAns13 As String = txtAnswerThirteen.Text
         Dim InTextAns14 As String = txtAnswerFourteen.Text
-        Dim InTextAns15 As String = txtAnswerfifteen.Text
+        Dim InTextAns15 As String = txtAnswerFifteen.Text
         Dim InTextAns16 As String = txtAnswerSixteen.Text
         Dim InTextAns17 As String = txtAnswerSeventeen.Text
         Dim InTextAns18 As String = txtAnswerEighteen.Text
@@ -344,7 +344,7 @@ Partial Public Class MadMinute
         If IsNumeric(txtAnswerFourteen.Text) AndAlso AnsFourteen = txtAnswerFourteen.Text Then
             TotalScore = TotalScore + 1
         End If
-        If IsNumeric(txtAnswerfifteen.Text) AndAlso AnsFifteen = txtAnswerfifteen.Text Then
+        If IsNumeric(txtAnswerFifteen.Text) AndAlso AnsFifteen = txtAnswerFifteen.Text Then
             TotalScore = TotalScore + 1
         End If
         If IsNumeric(txtAnswerSixteen.Text) AndAlso AnsSixteen = txtAnswerSixteen.Text Then

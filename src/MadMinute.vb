@@ -191,11 +191,7 @@ Partial Public Class MadMinute
     Friend WithEvents lblTopNumFifteen As System.Windows.Forms.Label
     Friend WithEvents lblBtmNumFifteen As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' VB identifiers are case-insensitive, so this lower-case spelling still matches any reference
-    ''' written as txtAnswerFifteen.
-    ''' </summary>
-    Friend WithEvents txtAnswerfifteen As System.Windows.Forms.TextBox
+    Friend WithEvents txtAnswerFifteen As System.Windows.Forms.TextBox
     Friend WithEvents lblBtmNumSixteen As System.Windows.Forms.Label
     Friend WithEvents lblTopNumSixteen As System.Windows.Forms.Label
     Friend WithEvents txtAnswerSixteen As System.Windows.Forms.TextBox
