@@ -19,19 +19,19 @@ Partial Public Class MadMinute
         End If
         ' Turns the timer state into the status text in two steps. An enabled timer gives
         ' "Active!" and a disabled one gives "Paused.".
-        Dim EParse As String
+        Dim TimerState As String
         If Timer1.Enabled = True Then
-            EParse = "Enabled"
+            TimerState = "Enabled"
         Else
-            EParse = "Disabled"
+            TimerState = "Disabled"
         End If
-        Dim LParse As String
-        If EParse = "Enabled" Then
-            LParse = "Active!"
+        Dim StatusText As String
+        If TimerState = "Enabled" Then
+            StatusText = "Active!"
         Else
-            LParse = "Paused."
+            StatusText = "Paused."
         End If
-        txtTestActiveStat.Text = LParse
+        txtTestActiveStat.Text = StatusText
     End Sub
 
     ''' <summary>
@@ -94,19 +94,19 @@ Partial Public Class MadMinute
         ' The box waits for OK. Because the title is empty, it shows the application title.
         MsgBox("Done? Let's see how you did...", MsgBoxStyle.OkOnly, vbNullString)
 
-        Dim EParse As String
+        Dim TimerState As String
         If Timer1.Enabled = True Then
-            EParse = "Enabled"
+            TimerState = "Enabled"
         Else
-            EParse = "Disabled"
+            TimerState = "Disabled"
         End If
-        Dim LParse As String
-        If EParse = "Enabled" Then
-            LParse = "Active!"
+        Dim StatusText As String
+        If TimerState = "Enabled" Then
+            StatusText = "Active!"
         Else
-            LParse = "Paused."
+            StatusText = "Paused."
         End If
-        txtTestActiveStat.Text = LParse
+        txtTestActiveStat.Text = StatusText
         ' Fills the blank boxes before they are copied and scored below.
         HandleNull()
         ' Each answer is copied as typed; no conversion is made here, so no entry can throw.

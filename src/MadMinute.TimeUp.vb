@@ -9,8 +9,8 @@ Partial Public Class MadMinute
     ''' comparisons and products below convert it implicitly and non-numeric text throws.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim Enable As String = ""
-        Dim Enabled As String = ""
+        Dim TimerState As String = ""
+        Dim StatusText As String = ""
 
         ' Disabling the timer before the first MsgBox keeps it from firing again while the modal
         ' box is processing messages. Another tick would run the whole scoring a second time on
@@ -24,17 +24,17 @@ Partial Public Class MadMinute
         ' Timer1 was just set to False, so this test always takes the Else branch and the status
         ' box always reads "Paused."
         If Timer1.Enabled = True Then
-            Enable = "Enabled"
+            TimerState = "Enabled"
         Else
-            Enable = "Disabled"
+            TimerState = "Disabled"
         End If
-        If Enable = "Enabled" Then
-            Enabled = "Active!"
+        If TimerState = "Enabled" Then
+            StatusText = "Active!"
         Else
-            Enabled = "Paused."
+            StatusText = "Paused."
         End If
 
-        txtTestActiveStat.Text = Enabled
+        txtTestActiveStat.Text = StatusText
 
         'Put a 0 in the textboxes if the user hasn't put anything in them
         If txtAnswerOne.Text = "" And lblTopNumOne.Text <> 0 And lblBtmNumOne.Text <> 0 Then
