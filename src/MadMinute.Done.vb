@@ -107,44 +107,13 @@ Partial Public Class MadMinute
             StatusText = "Paused."
         End If
         txtTestActiveStat.Text = StatusText
-        ' Fills the blank boxes before they are copied and scored below.
+        ' Fills the blank boxes before they are scored below.
         HandleNull()
-        ' Each answer is copied as typed; no conversion is made here, so no entry can throw.
-        Dim StuAnsOne As String = txtAnswerOne.Text
-        Dim StuAnsTwo As String = txtAnswerTwo.Text
-        Dim StuAnsThree As String = txtAnswerThree.Text
-        Dim StuAnsFour As String = txtAnswerFour.Text
-        Dim StuAnsFive As String = txtAnswerFive.Text
-        Dim StuAnsSix As String = txtAnswerSix.Text
-        Dim StuAnsSeven As String = txtAnswerSeven.Text
-        Dim StuAnsEight As String = txtAnswerEight.Text
-        Dim StuAnsNine As String = txtAnswerNine.Text
-        Dim StuAnsTen As String = txtAnswerTen.Text
-        Dim StuAnsEleven As String = txtAnswerEleven.Text
-        Dim StuAnsTwelve As String = txtAnswerTwelve.Text
-        Dim StuAnsThirteen As String = txtAnswerThirteen.Text
-        Dim StuAnsFourteen As String = txtAnswerFourteen.Text
-        Dim StuAnsFifteen As String = txtAnswerFifteen.Text
-        Dim StuAnsSixteen As String = txtAnswerSixteen.Text
-        Dim StuAnsSeventeen As String = txtAnswerSeventeen.Text
-        Dim StuAnsEighteen As String = txtAnswerEighteen.Text
-        Dim StuAnsNineteen As String = txtAnswerNineteen.Text
-        Dim StuAnsTwenty As String = txtAnswerTwenty.Text
-        Dim StuAnsTwentyone As String = txtAnswerTwentyone.Text
-        Dim StuAnsTwentytwo As String = txtAnswerTwentytwo.Text
-        Dim StuAnsTwentythree As String = txtAnswerTwentythree.Text
-        Dim StuAnsTwentyfour As String = txtAnswerTwentyfour.Text
-        Dim StuAnsTwentyfive As String = txtAnswerTwentyfive.Text
-        Dim StuAnsTwentysix As String = txtAnswerTwentysix.Text
-        Dim StuAnsTwentyseven As String = txtAnswerTwentyseven.Text
-        Dim StuAnsTwentyeight As String = txtAnswerTwentyeight.Text
-        Dim StuAnsTwentynine As String = txtAnswerTwentynine.Text
-        Dim StuAnsThirty As String = txtAnswerThirty.Text
         ' Products are taken only now, after the timer stops, so they match the problems on screen
         ' when Done was pressed.
         DoMath()
-        ' Scoring compares against the text as typed, not against the copies above. Text that is
-        ' not a number counts as wrong. Each match adds one, so each problem counts at most once.
+        ' Scoring compares against the text as typed. Text that is not a number counts as wrong.
+        ' Each match adds one, so each problem counts at most once.
         If IsNumeric(txtAnswerOne.Text) AndAlso AnsOne = txtAnswerOne.Text Then
             TotalScore = TotalScore + 1
         End If

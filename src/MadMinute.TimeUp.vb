@@ -232,42 +232,9 @@ Partial Public Class MadMinute
 #End Region
 
 #Region "Add answers"
-        ' Every answer box is non-empty by now. Each is copied as typed; no conversion is made
-        ' here, so no entry can throw.
-        Dim InTextAns1 As String = txtAnswerOne.Text
-        Dim InTextAns2 As String = txtAnswerTwo.Text
-        Dim InTextAns3 As String = txtAnswerThree.Text
-        Dim InTextAns4 As String = txtAnswerFour.Text
-        Dim InTextAns5 As String = txtAnswerFive.Text
-        Dim InTextAns6 As String = txtAnswerSix.Text
-        Dim InTextAns7 As String = txtAnswerSeven.Text
-        Dim InTextAns8 As String = txtAnswerEight.Text
-        Dim InTextAns9 As String = txtAnswerNine.Text
-        Dim InTextAns10 As String = txtAnswerTen.Text
-        Dim InTextAns11 As String = txtAnswerEleven.Text
-        Dim InTextAns12 As String = txtAnswerTwelve.Text
-        Dim InTextAns13 As String = txtAnswerThirteen.Text
-        Dim InTextAns14 As String = txtAnswerFourteen.Text
-        Dim InTextAns15 As String = txtAnswerFifteen.Text
-        Dim InTextAns16 As String = txtAnswerSixteen.Text
-        Dim InTextAns17 As String = txtAnswerSeventeen.Text
-        Dim InTextAns18 As String = txtAnswerEighteen.Text
-        Dim InTextAns19 As String = txtAnswerNineteen.Text
-        Dim InTextAns20 As String = txtAnswerTwenty.Text
-        Dim InTextAns21 As String = txtAnswerTwentyone.Text
-        Dim InTextAns22 As String = txtAnswerTwentytwo.Text
-        Dim InTextAns23 As String = txtAnswerTwentythree.Text
-        Dim InTextAns24 As String = txtAnswerTwentyfour.Text
-        Dim InTextAns25 As String = txtAnswerTwentyfive.Text
-        Dim InTextAns26 As String = txtAnswerTwentysix.Text
-        Dim InTextAns27 As String = txtAnswerTwentyseven.Text
-        Dim InTextAns28 As String = txtAnswerTwentyeight.Text
-        Dim InTextAns29 As String = txtAnswerTwentynine.Text
-        Dim InTextAns30 As String = txtAnswerThirty.Text
-
         ' Each label pair is converted to numbers and multiplied, so 7 and 8 give 56. The
-        ' comparisons below check the typed text against this product, not against the copies
-        ' above, and count text that is not a number as wrong.
+        ' comparisons below check the typed text against this product, and count text that is
+        ' not a number as wrong.
         AnsOne = lblTopNumOne.Text * lblBtmNumOne.Text
         AnsTwo = lblTopNumTwo.Text * lblBtmNumTwo.Text
         AnsThree = lblTopNumThree.Text * lblBtmNumThree.Text
