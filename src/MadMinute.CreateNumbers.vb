@@ -1,8 +1,6 @@
 Partial Public Class MadMinute
     Inherits System.Windows.Forms.Form
 
-    'Declaration of the variables for generation of Numbers One to Sixty 
-
     'Sub to create the random numbers to be displayed at the start of the game
     Public Sub CreateNumbers()
         ' Randomize reseeds Rnd from the system timer at the start of every round, so each round

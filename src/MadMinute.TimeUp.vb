@@ -1,14 +1,13 @@
 Partial Public Class MadMinute
     Inherits System.Windows.Forms.Form
 
-#Region "Variables"
-
     ''' <summary>
     ''' Runs when the drill time ends. It fills in blank answers, scores all thirty problems, shows
     ''' the result and ends the program. Every number label must hold numeric text, because the
     ''' comparisons and products below convert it implicitly and non-numeric text throws.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+#Region "Variables"
         Dim TimerState As String = ""
         Dim StatusText As String = ""
 
